@@ -1,0 +1,12 @@
+#!/usr/bin/env bash
+# Builds src/, stubs/ and tests/, starts a MariaDB private to this run on 127.0.0.1:3310,
+# runs the tests under Mono, then stops the database.
+set -uo pipefail
+cd "$(dirname "$0")/.."
+dotnet build tests -c Release -nologo -v q || exit 1
+data=$(mktemp -d)
+scripts/mariadb.sh start "$data/db" 3310 || exit 1
+trap 'scripts/mariadb.sh stop "$data/db"; rm -rf "$data"' EXIT
+packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: *//')
+mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+  tests/bin/Release/net48/BBDDTaltatecSocios.Tests.dll -appdomains required
