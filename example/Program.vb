@@ -1,3 +1,4 @@
+Imports BBDDTaltatecSocios
 Imports System.Globalization
 
 ' Adds a member with a farm and a receipt, then lists every member with its farms and receipts.

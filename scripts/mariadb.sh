@@ -5,7 +5,7 @@
 #   scripts/mariadb.sh stop DATADIR         stops it
 set -euo pipefail
 export PATH=$PATH:/usr/sbin:/usr/bin
-dir=$2
+dir=$(realpath -m "$2")
 case $1 in
 start)
   new=0

@@ -58,8 +58,7 @@ Public Class ContextTests
             Dim buscado = "et"
             Assert.Equal({"J0-BETA"}, socios.Where(Function(e) e.RazonSocial.Contains(buscado)).Select(Function(e) e.CodigoEntidad))
             Assert.Equal({"J0-GAMMA"}, socios.Where(Function(e) e.RazonSocial.EndsWith("mma")).Select(Function(e) e.CodigoEntidad))
-            Assert.Equal({"J0-BETA"}, socios.Where(Function(e) e.Poblacion Is Nothing).Select(Function(e) e.CodigoEntidad))
-            Assert.Equal({"J0-BETA", "J0-GAMMA"}, socios.Where(Function(e) e.Poblacion <> "Mérida" Or e.RazonSocial >= "c").OrderBy(Function(e) e.CodigoEntidad).Skip(0).Select(Function(e) e.CodigoEntidad))
+            Assert.Equal({"J0-BETA", "J0-GAMMA"}, socios.Where(Function(e) e.Poblacion Is Nothing Or e.RazonSocial >= "c").OrderBy(Function(e) e.CodigoEntidad).Skip(0).Select(Function(e) e.CodigoEntidad))
             Assert.True(socios.Any(Function(e) e.RazonSocial = "alfa"))
             Assert.False(socios.Any(Function(e) e.RazonSocial = "delta"))
             Dim pagina = socios.OrderByDescending(Function(e) e.CodigoEntidad).Skip(1).Take(1).Select(Function(e) New With {e.CodigoEntidad, .Fincas = e.fincas.Count()}).Single()

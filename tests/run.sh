@@ -7,6 +7,9 @@ dotnet build tests -c Release -nologo -v q || exit 1
 data=$(mktemp -d)
 scripts/mariadb.sh start "$data/db" 3310 || exit 1
 trap 'scripts/mariadb.sh stop "$data/db"; rm -rf "$data"' EXIT
+# The runner runs beside the tests, in one app domain, with the tests' config as its own.
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: *//')
-mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
-  tests/bin/Release/net48/BBDDTaltatecSocios.Tests.dll -appdomains required
+out=tests/bin/Release/net48
+cp "$packages"/xunit.runner.console/2.9.3/tools/net48/*.{exe,dll} "$out"/
+cp "$out"/BBDDTaltatecSocios.Tests.dll.config "$out"/xunit.console.exe.config
+mono "$out"/xunit.console.exe "$out"/BBDDTaltatecSocios.Tests.dll -noappdomain
