@@ -1,9 +1,10 @@
 #!/usr/bin/env bash
-# Builds src/, stubs/ and tests/, starts a MariaDB private to this run on 127.0.0.1:3310,
+# Builds src/, stubs/, tests/ and example/, starts a MariaDB private to this run on 127.0.0.1:3310,
 # runs the tests under Mono, then stops the database.
 set -uo pipefail
 cd "$(dirname "$0")/.."
 dotnet build tests -c Release -nologo -v q || exit 1
+dotnet build example -c Release -nologo -v q || exit 1
 data=$(mktemp -d)
 scripts/mariadb.sh start "$data/db" 3310 || exit 1
 trap 'scripts/mariadb.sh stop "$data/db"; rm -rf "$data"' EXIT
