@@ -166,9 +166,9 @@ Public Class SqlGenerator
                 Return New Stmt With {.From = String.Join(" CROSS JOIN ", parts), .Elem = el, .IsJoin = True}
             Case DbExpressionKind.UnionAll, DbExpressionKind.Except, DbExpressionKind.Intersect
                 Dim b = DirectCast(e, DbBinaryExpression)
-                Dim l = Rel(b.Left), r = Rel(b.Right), a = NewAlias()
+                Dim l = Rel(b.Left), r = Rel(b.Right)
                 Dim op = If(e.ExpressionKind = DbExpressionKind.UnionAll, " UNION ALL ", " " & e.ExpressionKind.ToString().ToUpperInvariant() & " ")
-                Return New Stmt With {.From = "((" & ToSql(l) & ")" & op & "(" & ToSql(r) & ")) AS " & Q(a), .Elem = Remap(l.Elem, "X", a, New HashSet(Of String), Nothing)}
+                Return Wrap("(" & ToSql(l) & ")" & op & "(" & ToSql(r) & ")", l.Elem)
             Case DbExpressionKind.NewInstance
                 If TypeOf e.ResultType.EdmType Is CollectionType Then ' a constant table, e.g. the single-row table of Any()
                     Dim a = NewAlias()
@@ -196,8 +196,13 @@ Public Class SqlGenerator
     End Function
 
     Private Function Wrap(s As Stmt) As Stmt
+        Return Wrap(ToSql(s), s.Elem)
+    End Function
+
+    ''' <summary>A derived table over a query whose columns Remap aliased from the row el.</summary>
+    Private Function Wrap(query As String, el As Object) As Stmt
         Dim a = NewAlias()
-        Return New Stmt With {.From = "(" & ToSql(s) & ") AS " & Q(a), .Elem = Remap(s.Elem, "X", a, New HashSet(Of String), Nothing)}
+        Return New Stmt With {.From = "(" & query & ") AS " & Q(a), .Elem = Remap(el, "X", a, New HashSet(Of String), Nothing)}
     End Function
 
     ''' <summary>Gives each leaf of a row a unique column alias; returns the row as seen from outside (tbl.alias).</summary>
@@ -258,6 +263,12 @@ Public Class SqlGenerator
         Return Sql(e)
     End Function
 
+    Private Shared ReadOnly Operators As New Dictionary(Of DbExpressionKind, String) From {
+        {DbExpressionKind.Equals, " = "}, {DbExpressionKind.NotEquals, " <> "}, {DbExpressionKind.LessThan, " < "},
+        {DbExpressionKind.LessThanOrEquals, " <= "}, {DbExpressionKind.GreaterThan, " > "}, {DbExpressionKind.GreaterThanOrEquals, " >= "},
+        {DbExpressionKind.And, " AND "}, {DbExpressionKind.Or, " OR "}, {DbExpressionKind.Plus, " + "}, {DbExpressionKind.Minus, " - "},
+        {DbExpressionKind.Multiply, " * "}, {DbExpressionKind.Divide, " / "}, {DbExpressionKind.Modulo, " % "}}
+
     Private Function Sql(e As DbExpression) As String
         Select Case e.ExpressionKind
             Case DbExpressionKind.Constant : Return Param(DirectCast(e, DbConstantExpression).Value, e.ResultType)
@@ -267,14 +278,9 @@ Public Class SqlGenerator
                 Dim x = TryCast(Elem(e), String)
                 If x Is Nothing Then Throw New NotSupportedException("MariaDB provider: a row used as a value")
                 Return x
-            Case DbExpressionKind.Equals, DbExpressionKind.NotEquals, DbExpressionKind.LessThan, DbExpressionKind.LessThanOrEquals, DbExpressionKind.GreaterThan, DbExpressionKind.GreaterThanOrEquals
-                Dim ops As New Dictionary(Of DbExpressionKind, String) From {{DbExpressionKind.Equals, " = "}, {DbExpressionKind.NotEquals, " <> "}, {DbExpressionKind.LessThan, " < "},
-                    {DbExpressionKind.LessThanOrEquals, " <= "}, {DbExpressionKind.GreaterThan, " > "}, {DbExpressionKind.GreaterThanOrEquals, " >= "}}
+            Case DbExpressionKind.Equals, DbExpressionKind.NotEquals, DbExpressionKind.LessThan, DbExpressionKind.LessThanOrEquals, DbExpressionKind.GreaterThan, DbExpressionKind.GreaterThanOrEquals, DbExpressionKind.And, DbExpressionKind.Or
                 Dim c = DirectCast(e, DbBinaryExpression)
-                Return "(" & Sql(c.Left) & ops(e.ExpressionKind) & Sql(c.Right) & ")"
-            Case DbExpressionKind.And, DbExpressionKind.Or
-                Dim c = DirectCast(e, DbBinaryExpression)
-                Return "(" & Sql(c.Left) & If(e.ExpressionKind = DbExpressionKind.And, " AND ", " OR ") & Sql(c.Right) & ")"
+                Return "(" & Sql(c.Left) & Operators(e.ExpressionKind) & Sql(c.Right) & ")"
             Case DbExpressionKind.Not : Return "(NOT " & Sql(DirectCast(e, DbNotExpression).Argument) & ")"
             Case DbExpressionKind.IsNull : Return "(" & Sql(DirectCast(e, DbIsNullExpression).Argument) & " IS NULL)"
             Case DbExpressionKind.Like
@@ -299,8 +305,7 @@ Public Class SqlGenerator
                 End Select
             Case DbExpressionKind.Plus, DbExpressionKind.Minus, DbExpressionKind.Multiply, DbExpressionKind.Divide, DbExpressionKind.Modulo
                 Dim a = DirectCast(e, DbArithmeticExpression).Arguments
-                Dim op = "+-*/%"("Plus Minus Multiply Divide Modulo".Split(" "c).ToList().IndexOf(e.ExpressionKind.ToString()))
-                Return "(" & Sql(a(0)) & " " & op & " " & Sql(a(1)) & ")"
+                Return "(" & Sql(a(0)) & Operators(e.ExpressionKind) & Sql(a(1)) & ")"
             Case DbExpressionKind.UnaryMinus : Return "(-" & Sql(DirectCast(e, DbArithmeticExpression).Arguments(0)) & ")"
             Case DbExpressionKind.Function : Return FunctionSql(DirectCast(e, DbFunctionExpression))
             Case DbExpressionKind.IsEmpty : Return "NOT EXISTS (" & SubQuery(DirectCast(e, DbIsEmptyExpression).Argument) & ")"
