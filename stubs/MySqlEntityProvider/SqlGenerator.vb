@@ -305,7 +305,9 @@ Public Class SqlGenerator
                 End Select
             Case DbExpressionKind.Plus, DbExpressionKind.Minus, DbExpressionKind.Multiply, DbExpressionKind.Divide, DbExpressionKind.Modulo
                 Dim a = DirectCast(e, DbArithmeticExpression).Arguments
-                Return "(" & Sql(a(0)) & Operators(e.ExpressionKind) & Sql(a(1)) & ")"
+                ' Between integers, / is MariaDB's decimal division: integer division is DIV, which truncates like .NET.
+                Dim op = If(e.ExpressionKind = DbExpressionKind.Divide AndAlso {"Byte", "SByte", "Int16", "Int32", "Int64"}.Contains(Kind(e.ResultType)), " DIV ", Operators(e.ExpressionKind))
+                Return "(" & Sql(a(0)) & op & Sql(a(1)) & ")"
             Case DbExpressionKind.UnaryMinus : Return "(-" & Sql(DirectCast(e, DbArithmeticExpression).Arguments(0)) & ")"
             Case DbExpressionKind.Function : Return FunctionSql(DirectCast(e, DbFunctionExpression))
             Case DbExpressionKind.IsEmpty : Return "NOT EXISTS (" & SubQuery(DirectCast(e, DbIsEmptyExpression).Argument) & ")"
