@@ -29,6 +29,7 @@ End Class
 Public Class SqlGenerator
     Private ReadOnly cmd As MySqlCommand
     Private ReadOnly scope As New Dictionary(Of String, Object)
+    Private treeParameters As New List(Of String)
     Private aliasCount As Integer
 
     Public Sub New(cmd As MySqlCommand)
@@ -36,6 +37,7 @@ Public Class SqlGenerator
     End Sub
 
     Public Function Generate(tree As DbCommandTree) As String
+        treeParameters = tree.Parameters.Select(Function(p) p.Key).ToList()
         If TypeOf tree Is DbQueryCommandTree Then Return ToSql(Rel(DirectCast(tree, DbQueryCommandTree).Query))
         If TypeOf tree Is DbInsertCommandTree Then
             Dim t = DirectCast(tree, DbInsertCommandTree)
@@ -343,6 +345,9 @@ Public Class SqlGenerator
 
     Private Function Param(value As Object, type As TypeUsage) As String
         Dim name = "p" & cmd.Parameters.Count
+        Do While treeParameters.Contains(name, StringComparer.OrdinalIgnoreCase) ' an Entity SQL parameter may already be called p0
+            name &= "_"
+        Loop
         cmd.Parameters.Add(New MySqlParameter(name, value) With {.DbType = DbTypeOf(type)})
         Return "@" & name
     End Function
