@@ -64,7 +64,7 @@ Public Class ContextTests
             Dim pagina = socios.OrderByDescending(Function(e) e.CodigoEntidad).Skip(1).Take(1).Select(Function(e) New With {e.CodigoEntidad, .Fincas = e.fincas.Count()}).Single()
             Assert.Equal("J0-BETA", pagina.CodigoEntidad)
             Assert.Equal(1, pagina.Fincas)
-            Assert.Equal({"J0-BETA"}, contexto.CreateQuery(Of String)("SELECT VALUE e.CodigoEntidad FROM asajasociosEntities.entidades AS e WHERE e.CodigoEntidad <> @p0 AND e.RazonSocial = 'beta'", New Objects.ObjectParameter("p0", "J0-ALFA")))
+            Assert.Equal({"J0-BETA"}, contexto.CreateQuery(Of String)("SELECT VALUE e.CodigoEntidad FROM asajasociosEntities.entidades AS e WHERE e.CodigoEntidad <> @p1 AND e.RazonSocial = 'beta'", New Objects.ObjectParameter("p1", "J0-ALFA")))
             Assert.Equal({505, 506, 507}, contexto.fincas.Where(Function(f) f.idFinca >= 1010 And f.idFinca < 1020).OrderBy(Function(f) f.idFinca).Select(Function(f) (f.idFinca + 1) \ 2))
             Dim conFincas = contexto.entidades.Include("fincas").Where(Function(e) e.CodigoEntidad.StartsWith("J0-")).OrderBy(Function(e) e.CodigoEntidad).ToList()
             Assert.Equal({"de alfa", "de beta", "de gamma"}, conFincas.Select(Function(e) e.fincas.Single().NombreFinca))

@@ -73,12 +73,10 @@ Public NotInheritable Class MySqlProviderServices
 
     Protected Overrides Function CreateDbCommandDefinition(providerManifest As DbProviderManifest, commandTree As DbCommandTree) As DbCommandDefinition
         Dim cmd = New MySqlCommand()
-        cmd.CommandText = New SqlGenerator(cmd).Generate(commandTree)
         For Each p In commandTree.Parameters
-            If Not cmd.Parameters.Contains(p.Key) Then
-                cmd.Parameters.Add(New MySqlParameter(p.Key, Nothing) With {.DbType = SqlGenerator.DbTypeOf(p.Value)})
-            End If
+            cmd.Parameters.Add(New MySqlParameter(p.Key, Nothing) With {.DbType = SqlGenerator.DbTypeOf(p.Value)})
         Next
+        cmd.CommandText = New SqlGenerator(cmd).Generate(commandTree)
         Return CreateCommandDefinition(cmd)
     End Function
 End Class

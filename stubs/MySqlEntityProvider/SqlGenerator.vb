@@ -29,7 +29,6 @@ End Class
 Public Class SqlGenerator
     Private ReadOnly cmd As MySqlCommand
     Private ReadOnly scope As New Dictionary(Of String, Object)
-    Private treeParameters As New List(Of String)
     Private aliasCount As Integer
 
     Public Sub New(cmd As MySqlCommand)
@@ -37,7 +36,6 @@ Public Class SqlGenerator
     End Sub
 
     Public Function Generate(tree As DbCommandTree) As String
-        treeParameters = tree.Parameters.Select(Function(p) p.Key).ToList()
         If TypeOf tree Is DbQueryCommandTree Then Return ToSql(Rel(DirectCast(tree, DbQueryCommandTree).Query))
         If TypeOf tree Is DbInsertCommandTree Then
             Dim t = DirectCast(tree, DbInsertCommandTree)
@@ -265,6 +263,8 @@ Public Class SqlGenerator
         Return Sql(e)
     End Function
 
+    Private Shared ReadOnly IntegerKinds As String() = {"Byte", "SByte", "Int16", "Int32", "Int64"}
+
     Private Shared ReadOnly Operators As New Dictionary(Of DbExpressionKind, String) From {
         {DbExpressionKind.Equals, " = "}, {DbExpressionKind.NotEquals, " <> "}, {DbExpressionKind.LessThan, " < "},
         {DbExpressionKind.LessThanOrEquals, " <= "}, {DbExpressionKind.GreaterThan, " > "}, {DbExpressionKind.GreaterThanOrEquals, " >= "},
@@ -296,8 +296,8 @@ Public Class SqlGenerator
                 Return sb.Append(" ELSE ").Append(Sql(c.Else)).Append(" END").ToString()
             Case DbExpressionKind.Cast
                 Dim x = Sql(DirectCast(e, DbCastExpression).Argument)
+                If IntegerKinds.Contains(Kind(e.ResultType)) Then Return "CAST(" & x & " AS SIGNED)"
                 Select Case Kind(e.ResultType)
-                    Case "Byte", "SByte", "Int16", "Int32", "Int64" : Return "CAST(" & x & " AS SIGNED)"
                     Case "Single", "Double" : Return "CAST(" & x & " AS DOUBLE)"
                     Case "Decimal" : Return "CAST(" & x & " AS DECIMAL(38,10))"
                     Case "String" : Return "CAST(" & x & " AS CHAR)"
@@ -308,7 +308,7 @@ Public Class SqlGenerator
             Case DbExpressionKind.Plus, DbExpressionKind.Minus, DbExpressionKind.Multiply, DbExpressionKind.Divide, DbExpressionKind.Modulo
                 Dim a = DirectCast(e, DbArithmeticExpression).Arguments
                 ' Between integers, / is MariaDB's decimal division: integer division is DIV, which truncates like .NET.
-                Dim op = If(e.ExpressionKind = DbExpressionKind.Divide AndAlso {"Byte", "SByte", "Int16", "Int32", "Int64"}.Contains(Kind(e.ResultType)), " DIV ", Operators(e.ExpressionKind))
+                Dim op = If(e.ExpressionKind = DbExpressionKind.Divide AndAlso IntegerKinds.Contains(Kind(e.ResultType)), " DIV ", Operators(e.ExpressionKind))
                 Return "(" & Sql(a(0)) & op & Sql(a(1)) & ")"
             Case DbExpressionKind.UnaryMinus : Return "(-" & Sql(DirectCast(e, DbArithmeticExpression).Arguments(0)) & ")"
             Case DbExpressionKind.Function : Return FunctionSql(DirectCast(e, DbFunctionExpression))
@@ -345,7 +345,7 @@ Public Class SqlGenerator
 
     Private Function Param(value As Object, type As TypeUsage) As String
         Dim name = "p" & cmd.Parameters.Count
-        Do While treeParameters.Contains(name, StringComparer.OrdinalIgnoreCase) ' an Entity SQL parameter may already be called p0
+        Do While cmd.Parameters.Contains(name) ' the query's own parameters are already there, and one may be called p0
             name &= "_"
         Loop
         cmd.Parameters.Add(New MySqlParameter(name, value) With {.DbType = DbTypeOf(type)})
