@@ -8,7 +8,7 @@
 ''' </summary>
 <Global.System.Serializable(), _
  Global.System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName:="asajasociosModel", Name:="entidades"), _
- Global.System.Runtime.Serialization.DataContractAttribute([IsReference]:=True)> _
+ Global.System.Runtime.Serialization.DataContractAttribute(IsReference:=True)> _
 Public Class entidades
     Inherits Global.System.Data.Objects.DataClasses.EntityObject
 
